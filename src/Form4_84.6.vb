@@ -10,38 +10,38 @@ Partial Friend Class Form4_84
         '        gear
         If M_gia = 1 Then
             If M_sheal = 0 Then
-                If M_shaft = 8 Then M_N_ban = Left(M_N_ban, 2) & "00"
-                If M_shaft = 4 Then M_N_ban = Left(M_N_ban, 2) & "01"
-                If M_shaft = 1 Then M_N_ban = Left(M_N_ban, 2) & "02"
+                If M_shaft = 8 Then M_N_ban = VB.Left(M_N_ban, 2) & "00"
+                If M_shaft = 4 Then M_N_ban = VB.Left(M_N_ban, 2) & "01"
+                If M_shaft = 1 Then M_N_ban = VB.Left(M_N_ban, 2) & "02"
             Else
-                If M_shaft = 8 Then M_N_ban = Left(M_N_ban, 2) & "05"
-                If M_shaft = 4 Then M_N_ban = Left(M_N_ban, 2) & "06"
-                If M_shaft = 1 Then M_N_ban = Left(M_N_ban, 2) & "07"
+                If M_shaft = 8 Then M_N_ban = VB.Left(M_N_ban, 2) & "05"
+                If M_shaft = 4 Then M_N_ban = VB.Left(M_N_ban, 2) & "06"
+                If M_shaft = 1 Then M_N_ban = VB.Left(M_N_ban, 2) & "07"
             End If
         End If
-        If M_gia = 5 Then M_N_ban = Left(M_N_ban, 2) & "16"
-        If M_gia = 9 Then M_N_ban = Left(M_N_ban, 2) & "17"
-        If M_gia = 15 Then M_N_ban = Left(M_N_ban, 2) & "18"
-        If M_gia = 25 Then M_N_ban = Left(M_N_ban, 2) & "19"
+        If M_gia = 5 Then M_N_ban = VB.Left(M_N_ban, 2) & "16"
+        If M_gia = 9 Then M_N_ban = VB.Left(M_N_ban, 2) & "17"
+        If M_gia = 15 Then M_N_ban = VB.Left(M_N_ban, 2) & "18"
+        If M_gia = 25 Then M_N_ban = VB.Left(M_N_ban, 2) & "19"
         '        sensor
         If M_brk = 0 Then
             If M_sens = 32 Then
                 ' M_size here is the value held before this call, because it is only reloaded from
                 ' the data file further down.
-                If M_size < 60 Then M_N_ban = "30" & Right(M_N_ban, 2)
-                If M_size >= 60 Then M_N_ban = "33" & Right(M_N_ban, 2)
+                If M_size < 60 Then M_N_ban = "30" & VB.Right(M_N_ban, 2)
+                If M_size >= 60 Then M_N_ban = "33" & VB.Right(M_N_ban, 2)
             End If
-            If M_sens = 8 Then M_N_ban = "10" & Right(M_N_ban, 2)
-            If M_sens = 9 Then M_N_ban = "20" & Right(M_N_ban, 2)
-            If M_sens = 2 Then M_N_ban = "15" & Right(M_N_ban, 2)
+            If M_sens = 8 Then M_N_ban = "10" & VB.Right(M_N_ban, 2)
+            If M_sens = 9 Then M_N_ban = "20" & VB.Right(M_N_ban, 2)
+            If M_sens = 2 Then M_N_ban = "15" & VB.Right(M_N_ban, 2)
         Else
             If M_sens = 32 Then
-                If M_size < 60 Then M_N_ban = "80" & Right(M_N_ban, 2)
-                If M_size >= 60 Then M_N_ban = "83" & Right(M_N_ban, 2)
+                If M_size < 60 Then M_N_ban = "80" & VB.Right(M_N_ban, 2)
+                If M_size >= 60 Then M_N_ban = "83" & VB.Right(M_N_ban, 2)
             End If
-            If M_sens = 8 Then M_N_ban = "60" & Right(M_N_ban, 2)
-            If M_sens = 9 Then M_N_ban = "70" & Right(M_N_ban, 2)
-            If M_sens = 2 Then M_N_ban = "65" & Right(M_N_ban, 2)
+            If M_sens = 8 Then M_N_ban = "60" & VB.Right(M_N_ban, 2)
+            If M_sens = 9 Then M_N_ban = "70" & VB.Right(M_N_ban, 2)
+            If M_sens = 2 Then M_N_ban = "65" & VB.Right(M_N_ban, 2)
         End If
         M_E_ban = System.Convert.ToString("000")
         If M_volt = 200 Then M_E_ban = System.Convert.ToString("200")
@@ -239,16 +239,16 @@ Partial Friend Class Form4_84
         ' The motor cable family depends on the driver: TA8411 drivers take EU9635, all others
         ' take EU9614.
         If ComboBox2.SelectedIndex = 1 Then
-            If Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N10 1m" Else dumy_s = "EU9614N10 1m"
+            If VB.Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N10 1m" Else dumy_s = "EU9614N10 1m"
         End If
         If ComboBox2.SelectedIndex = 2 Then
-            If Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N30 3m" Else dumy_s = "EU9614N30 3m"
+            If VB.Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N30 3m" Else dumy_s = "EU9614N30 3m"
         End If
         If ComboBox2.SelectedIndex = 3 Then
-            If Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N50 5m" Else dumy_s = "EU9614N50 5m"
+            If VB.Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N50 5m" Else dumy_s = "EU9614N50 5m"
         End If
         If ComboBox2.SelectedIndex = 4 Then
-            If Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N100 10m" Else dumy_s = "EU9614N100 10m"
+            If VB.Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = "EU9635N100 10m" Else dumy_s = "EU9614N100 10m"
         End If
         TextBox3.Text = dumy_s
         M_cable_ = dumy_s
@@ -268,8 +268,8 @@ Partial Friend Class Form4_84
             i_f_volt_s = " DC 24 v"
             ' If D_TA_N_E starts with neither prefix, dumy_s still holds the motor cable text set
             ' earlier.
-            If Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = Left(D_TA_N_E, 6)
-            If Left(D_TA_N_E, 6) = "TA8410" Then dumy_s = Left(D_TA_N_E, 6)
+            If VB.Left(D_TA_N_E, 6) = "TA8411" Then dumy_s = VB.Left(D_TA_N_E, 6)
+            If VB.Left(D_TA_N_E, 6) = "TA8410" Then dumy_s = VB.Left(D_TA_N_E, 6)
             D_seriz = dumy_s & " Series"
             ' Both files are overwritten. Channels 1 and 2 equal aa_, so the loop writes identical
             ' comma-separated lines to each file and then closes it.
