@@ -21,13 +21,6 @@ Public Class Form4LineTests
         Program.Forms.i2_all_Form5.Button1.PerformClick()
     End Sub
 
-    Private Sub Type(ByVal form As Form, ByVal values As String)
-        For Each pair As String In values.Split(" "c)
-            Dim kv() As String = pair.Split("="c)
-            CType(form.GetType().GetField("_" & kv(0), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form), TextBox).Text = kv(1)
-        Next
-    End Sub
-
     <Fact>
     Public Sub SpecPathNarrowsToOneMotorAndShowsItsCatalogueRecord()
         BySpec()

@@ -46,6 +46,14 @@ Friend Module User
         End If
     End Sub
 
+    ''' <summary>Types values into an input form's boxes: "Text1=50 Text2=0.1 …".</summary>
+    Friend Sub Type(ByVal form As Form, ByVal values As String)
+        For Each pair As String In values.Split(" "c)
+            Dim kv() As String = pair.Split("="c)
+            CType(CallByName(form, kv(0), CallType.Get), TextBox).Text = kv(1)
+        Next
+    End Sub
+
     ''' <summary>Lets Timer1 tick, as the message loop does.</summary>
     Friend Sub Wait()
         For i As Integer = 1 To 5
