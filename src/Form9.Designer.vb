@@ -14,12 +14,12 @@ Partial Class Form9
         Me.Text1.Name = "Text1"
         Me.Text1.ReadOnly = True
         Me.Text1.ScrollBars = System.Windows.Forms.ScrollBars.Both
-        Me.Text1.Size = New System.Drawing.Size(776, 146)
+        Me.Text1.Size = New System.Drawing.Size(1076, 96)
         Me.Text1.WordWrap = False
         '
         'Form9
         '
-        Me.ClientSize = New System.Drawing.Size(800, 170)
+        Me.ClientSize = New System.Drawing.Size(1100, 120)
         Me.Controls.Add(Me.Text1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
