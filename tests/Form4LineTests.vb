@@ -180,6 +180,8 @@ Public Class Form4LineTests
         f4.Visible = True
         f4.Button8.PerformClick()
         Assert.Equal(lines, f9.Text1.Lines)
+        f9.Close()
+        Assert.True(menu.IsDisposed)
     End Sub
 
     <Fact>

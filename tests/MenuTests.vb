@@ -37,4 +37,14 @@ Public Class MenuTests
         menu.Button5.PerformClick()
         Assert.True(Program.Forms.Form1_84.Visible)
     End Sub
+
+    <Fact>
+    Public Sub Form5BuildsAndShowsItsLayout()
+        Using f5 As New Form5()
+            f5.Show()
+            Assert.True(f5.Frame208.Visible)
+            Assert.Equal("選定モータ仕様", f5.Frame208.Text)
+            Assert.Equal("選定品リストの作成", f5.Button1.Text)
+        End Using
+    End Sub
 End Class
