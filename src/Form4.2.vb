@@ -78,15 +78,17 @@ Partial Friend Class Form4
             End If
         End If
 
-        ' A single voltage candidate sets the flag even if the user chose nothing. The combo was
-        ' cleared above, so the confirmed entry is its only item and index 0 selects it.
+        ' A single voltage candidate sets the flag and the voltage even if the user chose nothing.
+        ' The combo is cleared, so the confirmed entry is its only item and index 0 selects it.
         If volt_data_n = 1 Then
             volt_select = 1
+            M_volt = volt_(1)
             If volt_(1) = 200 Or volt_(1) = 100 Then dumy_s = "AC " & CStr(volt_(1)) & " v"
             If volt_(1) = 48 Or volt_(1) = 24 Then dumy_s = "DC " & CStr(volt_(1)) & " v"
             Text1.Text = dumy_s
             Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi) '確定済み背景色（白）
             Combo1.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red) '確定済み文字色（赤）
+            Combo1.Items.Clear()
             Combo1.Items.Add(My.Resources.COMM_KETTEI) '"決定しました"
             Combo1.SelectedIndex = 0
         Else
@@ -101,6 +103,7 @@ Partial Friend Class Form4
 
         If watt_data_n = 1 Then
             watt_select = 1
+            M_watt = watt_(1)
             dumy_s = CStr(watt_(1)) & " w"
             Text2.Text = dumy_s
             Combo2.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi) '確定済み背景色（白）
@@ -117,6 +120,7 @@ Partial Friend Class Form4
 
         If size_data_n = 1 Then
             size_select = 1
+            M_size = size_(1)
             dumy_s = CStr(size_(1)) & My.Resources.COMM_MSG_KAKU
             Text3.Text = dumy_s
             Combo3.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi) '確定済み背景色（白）
@@ -133,9 +137,9 @@ Partial Friend Class Form4
 
         If gia_data_n = 1 Then
             gia_select = 1
-            ' The ratio is shown as a fraction after its label. For example, a ratio of 30 shows
-            ' "1/30".
-            dumy_s = My.Resources.COMM_GENSOKUHE & " 1/" & CStr(gia_(1))
+            M_gia = gia_(1)
+            ' The ratio is shown as a fraction. For example, a ratio of 30 shows "1/30".
+            dumy_s = "1/" & CStr(gia_(1))
             Text6.Text = dumy_s
             Combo6.Items.Clear()
             Combo6.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi) '確定済み背景色（白）

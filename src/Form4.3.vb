@@ -102,29 +102,34 @@ Partial Friend Class Form4
 
         '--電圧バン
         M_E_ban = "000"
-        ' Any other voltage leaves "000", so the key ends in "E000".
+        ' 48 V and 24 V motors take "620" and "520"; any other voltage leaves "000".
         If M_volt = 200 Then M_E_ban = "200"
         If M_volt = 100 Then M_E_ban = "100"
+        If M_volt = 48 Then M_E_ban = "620"
+        If M_volt = 24 Then M_E_ban = "520"
 
         ' For example, M_TS "TS4607", M_N_ban "3302" and M_E_ban "200" give the key
         ' "TS4607N3302E200".
         M_TS_N_E = M_TS & "N" & M_N_ban & "E" & M_E_ban
 
         ' The file is read field by field until one equals the key, so the key must exist in
-        ' data_file; if it does not, Input runs past the end of the file and throws before
-        ' FileClose.
+        ' data_file; if it does not, Input runs past the end of the file and throws, and the file
+        ' is closed all the same.
         FileOpen(1, data_file, OpenMode.Input)
-        Do
-            Input(1, dum_data)
-        Loop Until dum_data = M_TS_N_E
-        rd_data(1) = dum_data
-        ' A record is the key plus the 22 fields after it, filling rd_data(1) to rd_data(23), so
-        ' rd_data must allow index 23.
-        For loop_x = 2 To 23
-            Input(1, rd_data(loop_x))
-            dumy_s = rd_data(loop_x)
-        Next
-        FileClose(1)
+        Try
+            Do
+                Input(1, dum_data)
+            Loop Until dum_data = M_TS_N_E
+            rd_data(1) = dum_data
+            ' A record is the key plus the 22 fields after it, filling rd_data(1) to rd_data(23), so
+            ' rd_data must allow index 23.
+            For loop_x = 2 To 23
+                Input(1, rd_data(loop_x))
+                dumy_s = rd_data(loop_x)
+            Next
+        Finally
+            FileClose(1)
+        End Try
 
         '----------------------------------------
 

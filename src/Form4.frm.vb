@@ -283,6 +283,7 @@ Partial Friend Class Form4
 		watt_select = 0
 		size_select = 0
 		gia_select = 0
+		sens_select = 0
 		brk_select = 0
 		sheal_select = 0
 		shaft_select = 0

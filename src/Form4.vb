@@ -117,7 +117,7 @@ Partial Friend Class Form4
         If (V_M_rpm_ / 60 * t1_ / 2) + (V_M_rpm_ / 60 * t3_ / 2) < M_rev_ Then
             V_M_rpm_ = VM_ / (pi_ * D_) * 60 * GL_
         Else
-            V_M_rpm_ = M_rev_ / t1_ * 60 * GL_
+            V_M_rpm_ = M_rev_ / t1_ * 60
         End If
         V_M_rad_ = VM_ / (pi_ * D_) * 2 * pi_ * GL_
 
@@ -199,13 +199,13 @@ Partial Friend Class Form4
         JMOT_ = M_ins_
         TMOT_ = M_trq_
         Ta_ = (JL_ / eta_ + JMOT_) * alf_ / GL_
-        ' Only acceleration torque is counted for the index table.
+        ' Only acceleration torque is counted for the index table, so there is no load torque.
         T_ = Ta_
+        TL_ = 0
 
         T_hiri_ = T_ / TMOT_ * 100
         J_hiri_ = (JL_ + JMOT_) / JMOT_
 
-        ' TL_ is read here but not assigned in this routine.
         T_rms_ = System.Math.Sqrt(((Ta_ + TL_) ^ 2 * t1_ + TL_ ^ 2 * t2_ + (Ta_ - TL_) ^ 2 * t3_) / t5_)
         T_rms_hiri_ = T_rms_ / TMOT_ * 100
 
@@ -398,8 +398,8 @@ Partial Friend Class Form4
 
         bb_ = 0
         For aa_ = 1 To sel_n
-            ' Keeps rows whose column retu_ equals from_sel, compacted to the front. sel_n changes
-            ' only when a row matches.
+            ' Keeps rows whose column retu_ equals from_sel, compacted to the front. sel_n becomes
+            ' the number of matching rows.
             If Val(zan_sel_data(aa_, retu_)) = from_sel Then
                 bb_ = bb_ + 1
                 For cc_ = 1 To 10
@@ -410,6 +410,7 @@ Partial Friend Class Form4
                 sel_n = sel_data_n
             End If
         Next aa_
+        sel_n = bb_
         bb_ = 0
         For dd_ = 1 To sel_n
             bb_ = bb_ + 1

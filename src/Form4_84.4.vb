@@ -118,7 +118,7 @@ Partial Friend Class Form4_84
 		If V_M_rpm_ / 60 * t1_ / 2 + V_M_rpm_ / 60 * t3_ / 2 < M_rev_ Then
 			V_M_rpm_ = VM_ / (pi_ * D_) * 60 * GL_
 		Else
-			V_M_rpm_ = M_rev_ / t1_ * 60 * GL_
+			V_M_rpm_ = M_rev_ / t1_ * 60
 		End If
 		
 		V_M_rad_ = VM_ / (pi_ * D_) * 2 * pi_ * GL_
@@ -201,8 +201,9 @@ Partial Friend Class Form4_84
 		TMOT_ = M_trq_
 		
 		Ta_ = (JL_ / eta_ + JMOT_) * alf_ / GL_
-		' Index-table torque is acceleration torque alone.
+		' Index-table torque is acceleration torque alone, with no load torque.
 		T_ = Ta_
+		TL_ = 0
 		
 		T_hiri_ = T_ / TMOT_ * 100
 		J_hiri_ = (JL_ + JMOT_) / JMOT_
@@ -440,6 +441,7 @@ Partial Friend Class Form4_84
 			End If
 			
 		Next 
+		sel_n = bb_
 		
 		bb_ = 0
 		' Copies the filtered rows back over rows 1 to sel_n; rows of zan_sel_data past the new

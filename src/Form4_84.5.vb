@@ -87,9 +87,10 @@ Partial Friend Class Form4_84
 		
 		
 		' This pass goes by count, not by the select flag. One candidate forces volt_select to 1
-		' even if nothing was picked.
+		' and sets M_volt even if nothing was picked.
 		If volt_data_n = 1 Then
 			volt_select = 1
+			M_volt = volt_(1)
 			If volt_(1) = 200 Or volt_(1) = 100 Then
 				dumy_s = "AC " & volt_(1) & " v"
 			End If
@@ -99,6 +100,7 @@ Partial Friend Class Form4_84
 			Text1.Text = dumy_s
 			Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 			Combo1.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
+			Combo1.Items.Clear()
 			Combo1.Items.Add((My.Resources.COMM_KETTEI))
 			Combo1.SelectedIndex = 0
 		ElseIf My.Settings.Culture = "ja-JP" Then 
@@ -109,6 +111,7 @@ Partial Friend Class Form4_84
 		
 		If watt_data_n = 1 Then
 			watt_select = 1
+			M_watt = watt_(1)
 			dumy_s = watt_(1) & " w"
 			Text2.Text = dumy_s
 			Combo2.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
@@ -123,6 +126,7 @@ Partial Friend Class Form4_84
 		
 		If size_data_n = 1 Then
 			size_select = 1
+			M_size = size_(1)
 			dumy_s = size_(1) & My.Resources.COMM_MSG_KAKU
 			Text3.Text = dumy_s
 			Combo3.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
@@ -139,7 +143,8 @@ Partial Friend Class Form4_84
 		' sets sheal_data_n and shaft_data_n to 1, so those blocks take their fixed branch.
 		If gia_data_n = 1 Then
 			gia_select = 1
-			dumy_s = My.Resources.COMM_GENSOKUHE & " 1/" & gia_(1)
+			M_gia = gia_(1)
+			dumy_s = "1/" & gia_(1)
 			Text6.Text = dumy_s
 			Combo6.Items.Clear()
 			Combo6.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)

@@ -53,17 +53,20 @@ Partial Friend Class Form4_84
         M_TS_N_E = M_TS & "N" & M_N_ban & "E" & M_E_ban
         FileOpen(1, data_file, OpenMode.Input)
         ' This reads one field at a time until the key is found. If no record matches, Input runs
-        ' past the end of the file and raises an error with channel 1 still open.
-        Do
-            Input(1, dum_data)
-        Loop Until dum_data = M_TS_N_E
-        ' A record is its key followed by 22 fields, so rd_data(1..23) holds the whole record. The
-        ' field numbers used below depend on that layout.
-        rd_data(1) = dum_data
-        For loop_x = 2 To 23
-            Input(1, rd_data(loop_x))
-        Next
-        FileClose(1)
+        ' past the end of the file and raises an error, and channel 1 is closed all the same.
+        Try
+            Do
+                Input(1, dum_data)
+            Loop Until dum_data = M_TS_N_E
+            ' A record is its key followed by 22 fields, so rd_data(1..23) holds the whole record.
+            ' The field numbers used below depend on that layout.
+            rd_data(1) = dum_data
+            For loop_x = 2 To 23
+                Input(1, rd_data(loop_x))
+            Next
+        Finally
+            FileClose(1)
+        End Try
         M_sirz = rd_data(2)
         M_size = Val(rd_data(3))
         M_watt = Val(rd_data(4))

@@ -52,8 +52,7 @@ Public Class Form4LineTests
         Assert.Equal(Global.Project1.My.Resources.COMM_SITEI_END, f4.Text9.Text)
     End Sub
 
-    <Fact>
-    Public Sub BallScrewPathShowsTheRatiosOfBolSub()
+    Private Sub BallScrew()
         menu.Button1.PerformClick()
         Dim f3 = Program.Forms.Form3
         Type(f3, "Text1=50 Text2=0.1 Text3=10 Text4=20 Text5=500 Text6=500 Text7=0.1 Text8=300 Text9=2 Text10=0 Text11=0.1 Text12=0.3 Text13=0.9 Text14=7900 Text15=0 Text17=0.01 Text22=1.5")
@@ -62,6 +61,11 @@ Public Class Form4LineTests
         Assert.Equal(Global.Project1.My.Resources.COMM_MECHA_BALLSCR, f4.Label6.Text)
         Choose(f4, "AC 200 v", "400 w", "1/1", 0, 0, 0, 0)
         f4.ComboBox1.SelectedIndex = 1
+    End Sub
+
+    <Fact>
+    Public Sub BallScrewPathShowsTheRatiosOfBolSub()
+        BallScrew()
         Assert.Equal("TS4610N3300E200", f4.Text211.Text)
         Assert.Equal("SDA0400N112S0100", f4.Text214.Text)
         Assert.Equal("63", f4.Text215.Text)
@@ -84,10 +88,20 @@ Public Class Form4LineTests
         Assert.Equal("2.4", f4.Text216.Text)
         Assert.Equal("9.3", f4.Text217.Text)
         Assert.Equal("3437.7 rpm", f4.Text219.Text)
+        ' A short move never reaches the belt speed: the peak motor speed takes the gear once.
+        f4.Button4.PerformClick()
+        f6.Text8.Text = "50"
+        f6.Button1.PerformClick()
+        Choose(f4, "AC 200 v", "750 w", "1/9", 1, 0)
+        f4.ComboBox1.SelectedIndex = 0
+        Assert.Equal("859.4 rpm", f4.Text219.Text)
     End Sub
 
     <Fact>
     Public Sub IndexTablePathShowsTheRatiosOfIndSub()
+        ' The load torque of a ball screw selected before does not enter the index table's.
+        BallScrew()
+        menu.Show()
         menu.Button3.PerformClick()
         Dim f7 = Program.Forms.Form7
         Type(f7, "Text1=200 Text2=10 Text3=2700 Text4=7900 Text5=4 Text6=60 Text7=0.00001 Text8=60 Text9=0.25 Text10=0.1 Text11=1 Text12=0.1 Text13=20 Text14=20 Text17=0.9")
@@ -97,6 +111,7 @@ Public Class Form4LineTests
         Assert.Equal("TS4613N1507E200", f4.Text211.Text)
         Assert.Equal("14.8", f4.Text215.Text)
         Assert.Equal("58.2", f4.Text216.Text)
+        Assert.Equal("6.6", f4.Text217.Text)
         Assert.Equal("60 rpm", f4.Text219.Text)
     End Sub
 
@@ -182,6 +197,24 @@ Public Class Form4LineTests
         Assert.Equal(lines, f9.Text1.Lines)
         f9.Close()
         Assert.True(menu.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingCatalogueRecordFailsOnlyItsOwnLookup()
+        Dim catalogue As String = data_file
+        data_file = System.IO.Path.GetTempFileName()
+        Try
+            System.IO.File.WriteAllLines(data_file, Array.FindAll(System.IO.File.ReadAllLines(catalogue), Function(l) Not l.StartsWith("TS4609N1306E100,")))
+            BySpec()
+            Choose(f4, "AC 100 v", "200 w", "1/1", 3, 0, 1, 1)
+            Assert.ThrowsAny(Of Exception)(Sub() f4.ComboBox1.SelectedIndex = 1)
+        Finally
+            System.IO.File.Delete(data_file)
+            data_file = catalogue
+        End Try
+        f4.Button4.PerformClick()
+        ToOneMotor()
+        Assert.Equal("TS4609N1306E100", f4.Text211.Text)
     End Sub
 
     <Fact>

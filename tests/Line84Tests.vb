@@ -58,10 +58,20 @@ Public Class Line84Tests
         Assert.Equal(Global.Project1.My.Resources.COMM_EU9649N200_120W, f4.TextBox4.Text)
         f4.ComboBox2.SelectedIndex = 4
         Assert.Equal("EU9614N100 10m", f4.TextBox3.Text)
+        ' A short move never reaches the belt speed: the peak motor speed takes the gear once.
+        f4.Button4.PerformClick()
+        f6.Text8.Text = "20"
+        f6.Button1.PerformClick()
+        Choose(f4, "AC 200 v", "750 w", "1/9", 1, 0)
+        Assert.Equal("2291.8 rpm", f4.Text219.Text)
     End Sub
 
     <Fact>
     Public Sub LowVoltageMotorThroughIndexTableNeedsTwoTA8413Sets()
+        ' The load torque of a ball screw selected before does not enter the index table's.
+        BallScrew()
+        Choose(f4, "DC 48 v", "200 w", "1/1", 3, 0, 0, 1)
+        menu84.Show()
         menu84.Button3.PerformClick()
         Dim f7 = Program.Forms.Form7_84
         Type(f7, "Text1=300 Text2=10 Text3=2700 Text4=7900 Text5=8 Text6=100 Text7=0.00001 Text8=500 Text9=1 Text10=0.1 Text11=1 Text12=0.1 Text13=30 Text14=30 Text17=0.9")
@@ -70,8 +80,29 @@ Public Class Line84Tests
         Assert.Equal("TS4607N3307E520", f4.Text211.Text)
         Assert.Equal("3185.8", f4.Text215.Text)
         Assert.Equal("2503.4", f4.Text216.Text)
+        Assert.Equal("1424.7", f4.Text217.Text)
         Assert.Equal("500 rpm", f4.Text219.Text)
         Assert.Equal("TA8413 30w 2 Sets", f4.TextBox4.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ItemsFixedByTheLastPickTakeTheCandidateValues()
+        Dim f3 = BallScrew()
+        ' The ratio 1/25 leaves one motor: its voltage, wattage and size are fixed with it.
+        f4.Combo4.SelectedIndex = 1
+        f4.Combo5.SelectedIndex = 0
+        Pick(f4.Combo6, "1/25")
+        Assert.Equal("TS4607N1019E520", f4.Text211.Text)
+        f4.Button4.PerformClick()
+        f3.Button1.PerformClick()
+        ' The voltage leaves one motor, whose only ratio 1 is fixed with it.
+        f4.Combo4.SelectedIndex = 1
+        f4.Combo5.SelectedIndex = 0
+        f4.Combo7.SelectedIndex = 0
+        f4.Combo8.SelectedIndex = 1
+        Pick(f4.Combo1, "AC 100 v")
+        Assert.Equal("TS4623N1001E100", f4.Text211.Text)
+        Assert.Equal("1/1", f4.Text6.Text)
     End Sub
 
     <Fact>
