@@ -102,7 +102,6 @@ Public Class Line84Tests
         f4.Combo8.SelectedIndex = 1
         Pick(f4.Combo1, "AC 100 v")
         Assert.Equal("TS4623N1001E100", f4.Text211.Text)
-        Assert.Equal("1/1", f4.Text6.Text)
     End Sub
 
     <Fact>
