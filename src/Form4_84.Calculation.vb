@@ -3,9 +3,6 @@ Option Explicit On
 Partial Friend Class Form4_84
 	Inherits System.Windows.Forms.Form
 	
-#Region "Windows フォーム デザイナの生成したコード "
-#End Region 
-	
 	Sub bol_sub()
 		m_ = Val(Form3_84.Text1.Text)
 		JC_ = Val(Form3_84.Text2.Text)

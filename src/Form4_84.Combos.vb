@@ -3,8 +3,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Friend Class Form4_84
 	Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code "
-#End Region
     Private Sub Combo1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectedIndexChanged
         ' A list holding a single entry is ignored: nothing is stored, parsed or redrawn until it
         ' has at least two.

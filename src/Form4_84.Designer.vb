@@ -1,6 +1,6 @@
 Partial Friend Class Form4_84
     Inherits System.Windows.Forms.Form
-#Region "Windows 窗体设计器生成的代码 "
+#Region "Windows Form Designer generated code "
     Public WithEvents Combo3 As System.Windows.Forms.ComboBox
     Public WithEvents Text3 As System.Windows.Forms.TextBox
     Public WithEvents Frame3 As System.Windows.Forms.GroupBox
