@@ -158,7 +158,7 @@ Partial Friend Class Form4
         Me.Refresh()
 
 
-        Me.Text210.Text = "TBL " & M_sirz & "  " & CType(M_size, String) & " mm"
+        Me.Text210.Text = "TBL " & M_sirz & "  " & M_size & " mm"
 
         Me.Text211.Text = M_TS_N_E
 
@@ -220,7 +220,7 @@ Partial Friend Class Form4
         Label216.Text = ""
 
         'hoznentai ene. surtai
-        Eee_ = T_ * (V_M_rad_ - 0) * t3_ * 0.5
+        Eee_ = T_ * V_M_rad_ * t3_ * 0.5
 
         If M_E_ban = "200" Then
             D_C_F = 0.00094
@@ -287,8 +287,6 @@ Partial Friend Class Form4
         Ecc_ = 0.5 * D_C_F * (hi_volt ^ 2 - no_volt ^ 2)
 
 
-        t3_ *= 1
-        t4_ *= 1
         '超える電力
         P_watt = (Eee_ - Ecc_) / (t3_ + t4_ + t1_)
         ' A negative result means the capacitor absorbs all the returned energy, so the text says
@@ -526,7 +524,6 @@ Partial Friend Class Form4
             If kikou_sel = i2_all_ Then
                 kikou_s = My.Resources.COMM_SEL_MOTORSPEC
             End If
-            M_sirz = CStr(M_sirz)
             M_size_s = CStr(CInt(M_size))
             M_watt_s = CStr(CInt(M_watt))
             M_volt_s = CStr(CInt(M_volt))

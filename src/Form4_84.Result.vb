@@ -6,7 +6,7 @@ Partial Friend Class Form4_84
         ' hold the gear/shaft code. Each step below replaces only its own half, so the two steps
         ' can run in either order. Any half that no rule matches stays "00". Example: M_gia=5,
         ' M_brk=0, M_sens=8 gives "1016".
-        M_N_ban = System.Convert.ToString("0000")
+        M_N_ban = "0000"
         '        gear
         If M_gia = 1 Then
             If M_sheal = 0 Then
@@ -43,11 +43,11 @@ Partial Friend Class Form4_84
             If M_sens = 9 Then M_N_ban = "70" & VB.Right(M_N_ban, 2)
             If M_sens = 2 Then M_N_ban = "65" & VB.Right(M_N_ban, 2)
         End If
-        M_E_ban = System.Convert.ToString("000")
-        If M_volt = 200 Then M_E_ban = System.Convert.ToString("200")
-        If M_volt = 100 Then M_E_ban = System.Convert.ToString("100")
-        If M_volt = 48 Then M_E_ban = System.Convert.ToString("620")
-        If M_volt = 24 Then M_E_ban = System.Convert.ToString("520")
+        M_E_ban = "000"
+        If M_volt = 200 Then M_E_ban = "200"
+        If M_volt = 100 Then M_E_ban = "100"
+        If M_volt = 48 Then M_E_ban = "620"
+        If M_volt = 24 Then M_E_ban = "520"
         ' The search key looks like M_TS & "N1016E200" for the example above, which must match a
         ' record key in data_file exactly.
         M_TS_N_E = M_TS & "N" & M_N_ban & "E" & M_E_ban
@@ -119,7 +119,7 @@ Partial Friend Class Form4_84
         Label216.Text = ""
         ' This is the regenerated energy over the deceleration time t3_, taken as torque times
         ' speed over a linear ramp. Example: T_=1, V_M_rad_=300, t3_=0.1 gives 15.
-        Eee_ = T_ * (V_M_rad_ - 0) * t3_ / 2
+        Eee_ = T_ * V_M_rad_ * t3_ / 2
         ' When no rule below matches the voltage and M_TS, D_C_F, Hi_volt and No_volt keep the
         ' values they already held.
         If M_E_ban = "200" Then D_C_F = 0.00054
@@ -148,8 +148,6 @@ Partial Friend Class Form4_84
         ' This is the energy the bus can absorb rising from No_volt to Hi_volt. Example for "200":
         ' 0.5*0.00054*(400^2-280^2) = 22.032.
         Ecc_ = 0.5 * D_C_F * (Hi_volt ^ 2 - No_volt ^ 2)
-        t3_ = t3_ * 1
-        t4_ = t4_ * 1
         ' This is the average power to dissipate over t1_+t3_+t4_. If it is negative, the bus
         ' absorbs everything and no resistor is needed. At exactly 0, no branch sets dumy_s, so it
         ' keeps its previous text.
@@ -263,7 +261,6 @@ Partial Friend Class Form4_84
             If kikou_sel = blt_ Then kikou_s = My.Resources.COMM_MECHA_CONVEYOR
             If kikou_sel = ind_ Then kikou_s = My.Resources.COMM_MECHA_INDEX
             If kikou_sel = i2_all_ Then kikou_s = My.Resources.COMM_SEL_MOTORSPEC
-            M_sirz = M_sirz
             M_size_s = M_size
             M_watt_s = M_watt
             M_volt_s = M_volt
