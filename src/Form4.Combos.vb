@@ -131,10 +131,10 @@ Partial Friend Class Form4
 		End If
 		sens_select = 1
 		
-		' The index maps to a code: 0 to &H20 (32), 1 to 8, 2 to 9, 3 to 1, 4 to 2. Any other
+		' The index maps to a code: 0 to 32, 1 to 8, 2 to 9, 3 to 1, 4 to 2. Any other
 		' index keeps the previous sens_.
 		If Combo4.SelectedIndex = 0 Then
-			sens_ = &H20S
+			sens_ = 32
 		End If
 		If Combo4.SelectedIndex = 1 Then
 			sens_ = 8
@@ -242,9 +242,9 @@ Partial Friend Class Form4
 			Exit Sub
 		End If
 		shaft_select = 1
-		' &H8S is 8, so the codes are 8, 4 and 1 for indices 0 to 2.
+		' The codes are 8, 4 and 1 for indices 0 to 2.
 		If Combo8.SelectedIndex = 0 Then
-			M_shaft = &H8S
+			M_shaft = 8
 		End If
 		If Combo8.SelectedIndex = 1 Then
 			M_shaft = 4
@@ -252,7 +252,6 @@ Partial Friend Class Form4
 		If Combo8.SelectedIndex = 2 Then
 			M_shaft = 1
 		End If
-		shaft_select = 1
 		
 		shaft_data_n = 1
 		

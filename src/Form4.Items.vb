@@ -314,7 +314,6 @@ Partial Friend Class Form4
                                                 all_select_2 = 0
                                             Else
                                                 all_select_2 = 1
-                                                all_select_2 = 1
                                             End If
                                         Else
                                             ' Any unconfirmed item leaves the not-selected message

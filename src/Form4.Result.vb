@@ -524,9 +524,9 @@ Partial Friend Class Form4
             If kikou_sel = i2_all_ Then
                 kikou_s = My.Resources.COMM_SEL_MOTORSPEC
             End If
-            M_size_s = CStr(CInt(M_size))
-            M_watt_s = CStr(CInt(M_watt))
-            M_volt_s = CStr(CInt(M_volt))
+            M_size_s = CStr(M_size)
+            M_watt_s = CStr(M_watt)
+            M_volt_s = CStr(M_volt)
             GL_s = CStr(GL_)
             ' The first 7 characters of the driver code name its series.
             dumy_s = VB.Left(D_TA_N_E, 7)
@@ -546,7 +546,7 @@ Partial Friend Class Form4
 
             ' This unlocks Button8, so the next screen opens only after a save.
             jp_ret_ = 1
-            Me.Button8.BackColor = System.Drawing.Color.FromArgb(CInt(color_whi))
+            Me.Button8.BackColor = System.Drawing.Color.FromArgb(color_whi)
             f5_text16_s = My.Resources.COMM_MENUIDOUKA    'intel 1/6000 select and push
 
         End If      'write okflg

@@ -245,7 +245,6 @@ Partial Friend Class Form4
         Next aa_
         bb_ = 0
         For aa_ = list_st_num To sel_n_d_
-            dumy_s = Val(zan_sel_data(aa_, 1))
             dumy_s = Val(zan_sel_data(aa_, 9))
             ' The label is column 2, then "mm" and column 9, then " +1/" and column 8.
             dumy_s = zan_sel_data(aa_, 2) & "  mm" & dumy_s

@@ -250,7 +250,6 @@ Partial Friend Class Form4_84
 		bb_ = 0
 		For aa_ = list_st_num To sel_n_d_
 			
-			dumy_s = Val(zan_sel_data(aa_, 1))
 			dumy_s = Val(zan_sel_data(aa_, 9))
 			
 			dumy_s = zan_sel_data(aa_, 2) & "  □" & dumy_s

@@ -168,7 +168,6 @@ Partial Friend Class Form4_84
         If Combo8.SelectedIndex = 2 Then
             M_shaft = 1
         End If
-        shaft_select = 1
         shaft_data_n = 1
         Text8.Text = Combo8.Text
         shitei_write()

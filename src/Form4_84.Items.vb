@@ -32,7 +32,7 @@ Partial Friend Class Form4_84
 				If volt_(aa_) = 48 Or volt_(aa_) = 24 Then
 					dumy_s = "DC " & volt_(aa_) & " v"
 				End If
-				Combo1.Items.Add((dumy_s))
+				Combo1.Items.Add(dumy_s)
 			Next aa_
 			Combo1.Text = My.Resources.COMM_MSG_KUDOUDENNATU
 		End If
@@ -44,7 +44,7 @@ Partial Friend Class Form4_84
 			End If
 		Else
 			For aa_ = 1 To watt_data_n
-				Combo2.Items.Add((watt_(aa_) & " w"))
+				Combo2.Items.Add(watt_(aa_) & " w")
 			Next aa_ 
 			Combo2.Text = My.Resources.COMM_MSG_WATTSUU
 		End If
@@ -56,7 +56,7 @@ Partial Friend Class Form4_84
 			End If
 		Else
 			For aa_ = 1 To size_data_n
-				Combo3.Items.Add((size_(aa_) & My.Resources.COMM_MSG_KAKU))
+				Combo3.Items.Add(size_(aa_) & My.Resources.COMM_MSG_KAKU)
 			Next aa_ 
 			Combo3.Text = My.Resources.COMM_MSG_KAKUSUU
 		End If
@@ -78,7 +78,7 @@ Partial Friend Class Form4_84
 				End If
 			Else
 				For aa_ = 1 To gia_data_n
-					Combo6.Items.Add(("1/" & gia_(aa_)))
+					Combo6.Items.Add("1/" & gia_(aa_))
 				Next aa_ 
 				Combo6.Text = My.Resources.COMM_GENSOKUHE
 			End If
@@ -101,7 +101,7 @@ Partial Friend Class Form4_84
 			Combo1.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 			Combo1.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
 			Combo1.Items.Clear()
-			Combo1.Items.Add((My.Resources.COMM_KETTEI))
+			Combo1.Items.Add(My.Resources.COMM_KETTEI)
 			Combo1.SelectedIndex = 0
 		ElseIf My.Settings.Culture = "ja-JP" Then 
 			Text1.Text = volt_data_n & My.Resources.COMM_VOL_SITEI
@@ -116,7 +116,7 @@ Partial Friend Class Form4_84
 			Text2.Text = dumy_s
 			Combo2.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 			Combo2.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-			Combo2.Items.Add((My.Resources.COMM_KETTEI))
+			Combo2.Items.Add(My.Resources.COMM_KETTEI)
 			Combo2.SelectedIndex = 0
 		ElseIf My.Settings.Culture = "ja-JP" Then 
 			Text2.Text = watt_data_n & My.Resources.COMM_WATT_SITEI
@@ -131,7 +131,7 @@ Partial Friend Class Form4_84
 			Text3.Text = dumy_s
 			Combo3.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 			Combo3.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-			Combo3.Items.Add((My.Resources.COMM_KETTEI))
+			Combo3.Items.Add(My.Resources.COMM_KETTEI)
 			Combo3.SelectedIndex = 0
 		ElseIf My.Settings.Culture = "ja-JP" Then 
 			Text3.Text = size_data_n & My.Resources.COMM_SIZE_SITEI
@@ -149,7 +149,7 @@ Partial Friend Class Form4_84
 			Combo6.Items.Clear()
 			Combo6.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 			Combo6.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-			Combo6.Items.Add((My.Resources.COMM_KETTEI))
+			Combo6.Items.Add(My.Resources.COMM_KETTEI)
 			Combo6.SelectedIndex = 0
 			
 			If gia_(1) = 1 Then
@@ -173,13 +173,13 @@ Partial Friend Class Form4_84
 				Combo7.Items.Clear()
 				Combo7.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 				Combo7.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-				Combo7.Items.Add((My.Resources.COMM_KETTEI))
+				Combo7.Items.Add(My.Resources.COMM_KETTEI)
 				Combo7.SelectedIndex = 0
 				
 				Combo8.Items.Clear()
 				Combo8.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 				Combo8.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-				Combo8.Items.Add((My.Resources.COMM_KETTEI))
+				Combo8.Items.Add(My.Resources.COMM_KETTEI)
 				Combo8.SelectedIndex = 0
 			End If
 		Else
@@ -191,7 +191,7 @@ Partial Friend Class Form4_84
 			Combo6.Items.Clear()
 			For aa_ = 1 To gia_data_n
 				
-				Combo6.Items.Add(("1/" & gia_(aa_)))
+				Combo6.Items.Add("1/" & gia_(aa_))
 			Next aa_ 
 			Combo6.Text = My.Resources.COMM_GENSOKUHE
 		End If
@@ -219,7 +219,7 @@ Partial Friend Class Form4_84
 			Combo4.Items.Clear()
 			Combo4.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 			Combo4.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-			Combo4.Items.Add((My.Resources.COMM_KETTEI))
+			Combo4.Items.Add(My.Resources.COMM_KETTEI)
 			Combo4.SelectedIndex = 0
 		Else
 			Text4.Text = My.Resources.COMM_4SYURUI_SENSOR
@@ -238,7 +238,7 @@ Partial Friend Class Form4_84
 			Combo5.Items.Clear()
 			Combo5.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 			Combo5.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-			Combo5.Items.Add((My.Resources.COMM_KETTEI))
+			Combo5.Items.Add(My.Resources.COMM_KETTEI)
 			Combo5.SelectedIndex = 0
 		Else
 			Text5.Text = My.Resources.COMM_BRAKE_SITEI
@@ -259,7 +259,7 @@ Partial Friend Class Form4_84
 				Combo7.Items.Clear()
 				Combo7.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 				Combo7.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-				Combo7.Items.Add((My.Resources.COMM_KETTEI))
+				Combo7.Items.Add(My.Resources.COMM_KETTEI)
 				Combo7.SelectedIndex = 0
 			End If
 			If gia_(1) > 1 Then
@@ -268,7 +268,7 @@ Partial Friend Class Form4_84
 				Combo7.Items.Clear()
 				Combo7.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 				Combo7.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-				Combo7.Items.Add((My.Resources.COMM_KETTEI))
+				Combo7.Items.Add(My.Resources.COMM_KETTEI)
 				Combo7.SelectedIndex = 0
 			End If
 		Else
@@ -292,7 +292,7 @@ Partial Friend Class Form4_84
 				Combo8.Items.Clear()
 				Combo8.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 				Combo8.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-				Combo8.Items.Add((My.Resources.COMM_KETTEI))
+				Combo8.Items.Add(My.Resources.COMM_KETTEI)
 				Combo8.SelectedIndex = 0
 			End If
 			If gia_(1) > 1 Then
@@ -301,7 +301,7 @@ Partial Friend Class Form4_84
 				Combo8.Items.Clear()
 				Combo8.BackColor = System.Drawing.ColorTranslator.FromOle(color_whi)
 				Combo8.ForeColor = System.Drawing.ColorTranslator.FromOle(color_red)
-				Combo8.Items.Add((My.Resources.COMM_KETTEI))
+				Combo8.Items.Add(My.Resources.COMM_KETTEI)
 				Combo8.SelectedIndex = 0
 			End If
 		Else
@@ -336,7 +336,6 @@ Partial Friend Class Form4_84
 										If Frame208.Visible = True Then
 											all_select_2 = 0
 										Else
-											all_select_2 = 1
 											all_select_2 = 1
 										End If
 									Else
@@ -418,54 +417,54 @@ Partial Friend Class Form4_84
 			If volt_(aa_) = 48 Or volt_(aa_) = 24 Then
 				dumy_s = "DC " & volt_(aa_) & " v"
 			End If
-			Combo1.Items.Add((dumy_s))
+			Combo1.Items.Add(dumy_s)
 		Next aa_
 		Combo1.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo1.Text = My.Resources.COMM_MSG_KUDOUDENNATU
 
 		For aa_ = 1 To watt_data_n
-			Combo2.Items.Add((watt_(aa_) & " w"))
+			Combo2.Items.Add(watt_(aa_) & " w")
 		Next aa_ 
 		Combo2.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo2.Text = My.Resources.COMM_MSG_WATTSUU
 		
 		For aa_ = 1 To size_data_n
-			Combo3.Items.Add((size_(aa_) & My.Resources.COMM_MSG_KAKU))
+			Combo3.Items.Add(size_(aa_) & My.Resources.COMM_MSG_KAKU)
 		Next aa_ 
 		Combo3.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo3.Text = My.Resources.COMM_MSG_KAKUSUU
 		
 		For aa_ = 1 To gia_data_n
-			Combo6.Items.Add(("1/" & gia_(aa_)))
+			Combo6.Items.Add("1/" & gia_(aa_))
 		Next aa_ 
 		Combo6.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo6.Text = My.Resources.COMM_GENSOKUHE
 		
 		' The item order here is 0 to 3 in Combo4. Adding or moving an entry changes which index
 		' each sensor gets.
-		Combo4.Items.Add((My.Resources.COMM_RESOLVER))
-		Combo4.Items.Add((My.Resources.COMM_17bit_INC))
-		Combo4.Items.Add((My.Resources.COMM_17bit_ABS))
-		Combo4.Items.Add((My.Resources.COMM_2048_INC))
+		Combo4.Items.Add(My.Resources.COMM_RESOLVER)
+		Combo4.Items.Add(My.Resources.COMM_17bit_INC)
+		Combo4.Items.Add(My.Resources.COMM_17bit_ABS)
+		Combo4.Items.Add(My.Resources.COMM_2048_INC)
 		
 		Combo4.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo4.Text = My.Resources.COMM_SENSOR
 		
-		Combo5.Items.Add((My.Resources.COMM_NASI))
-		Combo5.Items.Add((My.Resources.COMM_TUKI))
+		Combo5.Items.Add(My.Resources.COMM_NASI)
+		Combo5.Items.Add(My.Resources.COMM_TUKI)
 		
 		Combo5.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo5.Text = My.Resources.COMM_Brake
 		
-		Combo7.Items.Add((My.Resources.COMM_NASI))
-		Combo7.Items.Add((My.Resources.COMM_TUKI))
+		Combo7.Items.Add(My.Resources.COMM_NASI)
+		Combo7.Items.Add(My.Resources.COMM_TUKI)
 		
 		Combo7.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo7.Text = My.Resources.COMM_OIL_SEAL
 		
-		Combo8.Items.Add((My.Resources.COMM_MARUJIKU))
-		Combo8.Items.Add((My.Resources.COMM_D_CUT))
-		Combo8.Items.Add((My.Resources.COMM_Key_MIZU))
+		Combo8.Items.Add(My.Resources.COMM_MARUJIKU)
+		Combo8.Items.Add(My.Resources.COMM_D_CUT)
+		Combo8.Items.Add(My.Resources.COMM_Key_MIZU)
 		
 		Combo8.ForeColor = System.Drawing.ColorTranslator.FromOle(color_brk)
 		Combo8.Text = My.Resources.COMM_JIKUTANNKEIJYOU

@@ -283,7 +283,7 @@ Partial Friend Class Form4_84
             Next
             ' Enables Button8 only after a successful save.
             jp_ret_ = 1
-            Button8.BackColor = System.Drawing.Color.FromArgb(CInt(color_whi))
+            Button8.BackColor = System.Drawing.Color.FromArgb(color_whi)
             f5_text16_s = My.Resources.COMM_MENUIDOUKA
         End If
     End Sub
