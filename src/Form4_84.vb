@@ -2,10 +2,6 @@
 Partial Friend Class Form4_84
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
-	''' <summary>
-	''' Every control field below is Nothing until InitializeComponent returns. Any code added to
-	''' this constructor that touches a control must come after that call.
-	''' </summary>
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()
 		'This call is required by the Windows Form Designer.
@@ -13,31 +9,16 @@ Partial Friend Class Form4_84
 	End Sub
 	'Form overrides dispose to clean up the component list.
 	<System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
-		' Components in the container are managed objects. They are disposed only on an explicit
-		' Dispose, because during finalization they may already have been collected.
 		If Disposing Then
-			' The container stays Nothing when the designer placed nothing in it, so it must be
-			' checked before use.
 			If Not components Is Nothing Then
 				components.Dispose()
 			End If
 		End If
-		' This base call runs whether or not Disposing is True, so the form's window handle and
-		' child controls are released on both the explicit and the finalizer path. Keep it last,
-		' after the form's own components are gone.
 		MyBase.Dispose(Disposing)
 	End Sub
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
-	''' <summary>
-	''' This field is not declared WithEvents, so no Handles clause can bind to the tooltip's
-	''' events.
-	''' </summary>
 	Public ToolTip1 As System.Windows.Forms.ToolTip
-	''' <summary>
-	''' The numbered boxes run from 0 to 83 with no gaps. The order of these declarations has no
-	''' effect on layout, tab order or indexing, so they can be reordered freely.
-	''' </summary>
 	Public WithEvents _Text50_71 As System.Windows.Forms.TextBox
 	Public WithEvents _Text50_70 As System.Windows.Forms.TextBox
 	Public WithEvents _Text50_69 As System.Windows.Forms.TextBox
@@ -131,10 +112,6 @@ Partial Friend Class Form4_84
 	Public WithEvents Label101 As System.Windows.Forms.Label
 	Public WithEvents Frame105 As System.Windows.Forms.GroupBox
 	Public WithEvents Text116 As System.Windows.Forms.TextBox
-	''' <summary>
-	''' A Windows Forms timer raises Tick on the UI thread, so its handler can read and write these
-	''' controls directly. It does not fire while that thread is busy.
-	''' </summary>
 	Public WithEvents Timer1 As System.Windows.Forms.Timer
 	Public WithEvents Text9 As System.Windows.Forms.TextBox
 	Public WithEvents Combo8 As System.Windows.Forms.ComboBox
@@ -181,11 +158,6 @@ Partial Friend Class Form4_84
 	Public WithEvents Label1 As System.Windows.Forms.Label
 	Public WithEvents Label5 As System.Windows.Forms.Label
 	Public WithEvents Label4 As System.Windows.Forms.Label
-	''' <summary>
-	''' These fields are Public and WithEvents. Handlers elsewhere attach through Handles clauses,
-	''' and other parts of the program may refer to them by name, so renaming one breaks those
-	''' references. Assigning a new control to a field moves its Handles bindings to that control.
-	''' </summary>
 	Public WithEvents Button2 As System.Windows.Forms.Button
 	Public WithEvents Button1 As System.Windows.Forms.Button
 	Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
@@ -195,10 +167,6 @@ Partial Friend Class Form4_84
 	Public WithEvents Button6 As System.Windows.Forms.Button
 	Public WithEvents Label7 As System.Windows.Forms.Label
 	Public WithEvents Label6 As System.Windows.Forms.Label
-	''' <summary>
-	''' The font picker is a component, not a control. It shows nothing until code calls ShowDialog,
-	''' and only an OK result means the chosen font should be applied.
-	''' </summary>
 	Public WithEvents FontDialog1 As System.Windows.Forms.FontDialog
 	Public WithEvents Label11 As System.Windows.Forms.Label
 	Public WithEvents TextBox4 As System.Windows.Forms.TextBox
@@ -212,10 +180,6 @@ Partial Friend Class Form4_84
 	Public WithEvents Label10 As System.Windows.Forms.Label
 	Public WithEvents Label12 As System.Windows.Forms.Label
 	Public WithEvents Label13 As System.Windows.Forms.Label
-	''' <summary>
-	''' This region is rewritten by the Windows Form Designer, so manual edits here may be lost when
-	''' the form is next edited in the designer.
-	''' </summary>
 	Public WithEvents Button8 As System.Windows.Forms.Button
 #End Region 
 End Class
