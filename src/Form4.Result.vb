@@ -224,9 +224,9 @@ Partial Friend Class Form4
 
         If M_E_ban = "200" Then
             D_C_F = 0.00094
-            hi_volt = 400.0F
+            Hi_volt = 400.0F
 
-            no_volt = 280.0F      'maba ???
+            No_volt = 280.0F      'maba ???
 
             If (M_TS = "TS4610") Or (M_TS = "TS4613") Then
                 D_C_F = 0.00141
@@ -238,9 +238,9 @@ Partial Friend Class Form4
 
         If M_E_ban = "100" Then
             D_C_F = 0.00094
-            hi_volt = 200.0F
+            Hi_volt = 200.0F
 
-            no_volt = 140.0F      'maba ???
+            No_volt = 140.0F      'maba ???
 
             If M_TS = "TS4609" Then
                 D_C_F = 0.00141
@@ -249,9 +249,9 @@ Partial Friend Class Form4
 
         If M_E_ban = "620" Then
 
-            hi_volt = 58.0F
+            Hi_volt = 58.0F
 
-            no_volt = 48.0F      'maba ???
+            No_volt = 48.0F      'maba ???
 
             If M_TS = "TS4601" Then
                 D_C_F = 0.00047
@@ -266,9 +266,9 @@ Partial Friend Class Form4
 
         If M_E_ban = "520" Then
 
-            hi_volt = 32.0F
+            Hi_volt = 32.0F
 
-            no_volt = 24.0F      'maba ???
+            No_volt = 24.0F      'maba ???
 
             If M_TS = "TS4601" Then
                 D_C_F = 0.00047
@@ -281,10 +281,10 @@ Partial Friend Class Form4
             End If
         End If
 
-        ' This is the energy the DC link capacitor takes as its voltage rises from no_volt to
-        ' hi_volt. For 200 V: 0.5 * 0.00094 * (400^2 - 280^2) = 38.352. For 100 V: 0.5 * 0.00094 *
+        ' This is the energy the DC link capacitor takes as its voltage rises from No_volt to
+        ' Hi_volt. For 200 V: 0.5 * 0.00094 * (400^2 - 280^2) = 38.352. For 100 V: 0.5 * 0.00094 *
         ' (200^2 - 140^2) = 9.588.
-        Ecc_ = 0.5 * D_C_F * (hi_volt ^ 2 - no_volt ^ 2)
+        Ecc_ = 0.5 * D_C_F * (Hi_volt ^ 2 - No_volt ^ 2)
 
 
         '超える電力

@@ -101,9 +101,7 @@ Module Module1
 
 			''選択されたデータのコピー
 			zan_sel_data(zan_sel_loop, 1) = zan_data(loop_i, 1)
-			dumy_s = zan_sel_data(zan_sel_loop, 1)
 			zan_sel_data(zan_sel_loop, 2) = zan_data(loop_i, 2)
-			dumy_s = zan_sel_data(zan_sel_loop, 2)
 			' Columns 3 to 10 are reordered, not copied in sequence: they take source columns 8,
 			' 7, 12, 10, 13, 9, 6 and 14.
 			zan_sel_data(zan_sel_loop, 3) = zan_data(loop_i, 8)
